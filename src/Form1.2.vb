@@ -87,6 +87,8 @@ Partial Public Class Form1
         Try
             EmployeesBindingNavigator.Enabled = False
             Me.EmployeesBindingSource.AddNew()
+            ' Under Mono, AddNew leaves the position where it was. The new row is the last one.
+            Me.EmployeesBindingSource.MoveLast()
             Button2.Enabled = True
             Button4.Enabled = True
         Catch exNoNull As NoNullAllowedException
@@ -163,7 +165,7 @@ Partial Public Class Form1
                 Me.EmployeesBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(CabdataDataSet)
             End If
-        Catch exRef As OleDb.OleDbException
+        Catch exRef As Common.DbException
             MsgBox("Can't delete this record. This employee has related jobs")
             ' The reload brings back the row that RemoveCurrent marked deleted, so the screen
             ' matches the database again.
@@ -197,6 +199,8 @@ Partial Public Class Form1
         Try
             BindingNavigator1.Enabled = False
             Me.CustomersBindingSource.AddNew()
+            ' Under Mono, AddNew leaves the position where it was. The new row is the last one.
+            Me.CustomersBindingSource.MoveLast()
             Button7.Enabled = True
             Button5.Enabled = True
         Catch exNoNull As NoNullAllowedException
@@ -263,7 +267,7 @@ Partial Public Class Form1
                 BindingNavigator1.Enabled = True
             End If
         Catch exPos As InvalidOperationException
-        Catch exRef As OleDb.OleDbException
+        Catch exRef As Common.DbException
             MsgBox("Can't delete this record. This customer has related jobs")
             ' The reload restores the customer row that was marked deleted but could not be
             ' removed.
@@ -504,6 +508,8 @@ Partial Public Class Form1
         ' gives 58. Rows that are not loaded are not counted.
         NewOrderId = MaxOrderId + 1
         Me.JobBindingSource.AddNew()
+        ' Under Mono, AddNew leaves the position where it was. The new row is the last one.
+        Me.JobBindingSource.MoveLast()
 
         Button11.Enabled = True
         Button9.Enabled = True
@@ -561,7 +567,7 @@ Partial Public Class Form1
                 Button10.Enabled = True
             Catch exNotExist As ArgumentException
 
-            Catch exRef As OleDb.OleDbException
+            Catch exRef As Common.DbException
 
             Catch exPos As InvalidOperationException
 
@@ -615,6 +621,9 @@ Partial Public Class Form1
     ''' Customers is reloaded each time this tab is entered, so it shows rows saved on other tabs.
     ''' </summary>
     Private Sub TabPage1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
+        ' Mono raises Enter again when the focus moves between two controls inside the tab. The
+        ' focus is then still inside, and a reload there would drop the record being edited.
+        If TabPage1.ContainsFocus Then Exit Sub
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
     End Sub
     Private Sub TabPage1_GiveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles TabPage1.GiveFeedback
@@ -682,6 +691,7 @@ Partial Public Class Form1
     ''' shown are current.
     ''' </summary>
     Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
+        If TabPage3.ContainsFocus Then Exit Sub
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
         Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
     End Sub
