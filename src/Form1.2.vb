@@ -24,8 +24,18 @@ Partial Public Class Form1
         Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
         Me.EmployeesTableAdapter.Fill(Me.CabdataDataSet.Employees)
+        AddHandler TotalFareTextBox.DataBindings("Text").Parse, AddressOf PoundsBinding_Parse
+        AddHandler DriverPaidTextBox.DataBindings("Text").Parse, AddressOf PoundsBinding_Parse
 
+    End Sub
 
+    ''' <summary>
+    ''' The fare and driver pay boxes show amounts in pounds, such as "£23.5". .NET reads them back
+    ''' into their decimal columns with the currency symbol allowed, and an empty box as no value;
+    ''' Mono does neither, so it is done here.
+    ''' </summary>
+    Private Sub PoundsBinding_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = If(CStr(e.Value) = "", DBNull.Value, Decimal.Parse(CStr(e.Value), Globalization.NumberStyles.Currency))
     End Sub
 
 
@@ -465,6 +475,11 @@ Partial Public Class Form1
 
         Else
             Me.Validate()
+            ' Under Mono, EndEdit does not pull the values of bound boxes into the row, so the values
+            ' that the code wrote into boxes that never had the focus are written here.
+            For Each box As TextBox In {OrderIdTextBox, CustomerIDTextBox1, EmployeeIDTextBox1, TotalFareTextBox, DriverPaidTextBox}
+                box.DataBindings("Text").WriteValue()
+            Next
             Me.JobBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(CabdataDataSet)
             ' After UpdateAll has written the rows, AcceptChanges marks every row in the data set
@@ -672,7 +687,6 @@ Partial Public Class Form1
         ComboBox4.Visible = True
         Button9.Enabled = True
         Button11.Enabled = True
-        Button2.Enabled = True
         Button10.Enabled = True
         BindingNavigator2.Enabled = True
 

@@ -1705,7 +1705,7 @@ Partial Class Form1
         '
         Me.OrderDateDateTimePicker.Checked = False
         Me.OrderDateDateTimePicker.CustomFormat = "dd/MM/yyyy           HH: mm"
-        Me.OrderDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.JobBindingSource, "OrderDate", True))
+        Me.OrderDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.JobBindingSource, "OrderDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Now))
         Me.OrderDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.OrderDateDateTimePicker.Location = New System.Drawing.Point(136, 16)
         Me.OrderDateDateTimePicker.Name = "OrderDateDateTimePicker"
@@ -1715,7 +1715,7 @@ Partial Class Form1
         'OnDateDateTimePicker
         '
         Me.OnDateDateTimePicker.CustomFormat = "dd/MM/yyyy           HH: mm"
-        Me.OnDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.JobBindingSource, "onDate", True))
+        Me.OnDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.JobBindingSource, "onDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Now))
         Me.OnDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.OnDateDateTimePicker.Location = New System.Drawing.Point(136, 48)
         Me.OnDateDateTimePicker.Name = "OnDateDateTimePicker"
