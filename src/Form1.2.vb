@@ -85,7 +85,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
 
     End Sub
 
@@ -190,7 +190,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Click
 
     End Sub
 
@@ -357,7 +357,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Click
 
     End Sub
 
@@ -649,6 +649,22 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub TabPage1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave
+
+    End Sub
+
+    ''' <summary>
+    ''' Employees is reloaded each time this tab is entered, so it shows rows saved elsewhere.
+    ''' </summary>
+    Private Sub TabPage2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
+        If TabPage2.ContainsFocus Then Exit Sub
+        Me.EmployeesTableAdapter.Fill(Me.CabdataDataSet.Employees)
+    End Sub
+
+    Private Sub TabPage2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.GotFocus
+
+    End Sub
+
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -708,6 +724,42 @@ Partial Public Class Form1
         If TabPage3.ContainsFocus Then Exit Sub
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
         Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
+    End Sub
+
+    Private Sub TabPage3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.GotFocus
+
+    End Sub
+
+    Private Sub TabPage3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Leave
+
+    End Sub
+
+    Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Modify opens the invoice header's boxes for editing.
+    ''' </summary>
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        SetCompanyInfoEnabled(True)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the invoice header and locks its boxes again.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Me.Validate()
+        Me.CompanyInfoBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(CabdataDataSet)
+        MsgBox("Record Saved Successfully")
+        SetCompanyInfoEnabled(False)
+    End Sub
+
+    Private Sub SetCompanyInfoEnabled(ByVal enabled As Boolean)
+        For Each box As TextBox In {CompanyNameTextBox1, AddressTextBox1, PhoneTextBox, FaxTextBox, EmailTextBox, WebTextBox, BankDetailsTextBox, PaymentTermsTextBox}
+            box.Enabled = enabled
+        Next
     End Sub
 
 End Class

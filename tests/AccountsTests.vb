@@ -87,6 +87,17 @@ Public Class AccountsTests
         Assert.NotEqual("Twin", StoredName(a, a.Existing))
     End Sub
 
+    <Theory, MemberData(NameOf(Tabs))>
+    Public Sub EnteringTheTabShowsRowsStoredSinceTheLoad(ByVal a As Account)
+        Open("TabPage5")
+        Execute("INSERT INTO " & a.Table & " (" & a.IdColumn & ") VALUES ('X9')")
+
+        CType(Find("TabControl1"), TabControl).SelectedTab = CType(Find(a.Tab), TabPage)
+        Application.DoEvents()
+
+        Assert.NotEqual(-1, CType(Find(a.Picker), ComboBox).FindStringExact("X9"))
+    End Sub
+
     Public Class Account
         Public Tab, Existing, NewButton, SaveButton, EditButton, DeleteButton, Picker, IdBox, NameBox, Table, IdColumn, NameColumn, Blank, Duplicate, HasJobs As String
 
