@@ -475,10 +475,10 @@ Partial Public Class Form1
 
         Else
             Me.Validate()
-            ' Under Mono, EndEdit does not pull the values of bound boxes into the row, so the values
-            ' that the code wrote into boxes that never had the focus are written here.
-            For Each box As TextBox In {OrderIdTextBox, CustomerIDTextBox1, EmployeeIDTextBox1, TotalFareTextBox, DriverPaidTextBox}
-                box.DataBindings("Text").WriteValue()
+            ' Under Mono, EndEdit does not pull the values of bound controls into the row, so the
+            ' values that the code wrote into boxes, and the dates the pickers show, are written here.
+            For Each box As Control In {OrderIdTextBox, CustomerIDTextBox1, EmployeeIDTextBox1, TotalFareTextBox, DriverPaidTextBox, OrderDateDateTimePicker, OnDateDateTimePicker}
+                box.DataBindings(0).WriteValue()
             Next
             Me.JobBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(CabdataDataSet)

@@ -25,7 +25,6 @@ Public Class JobsTests
         Pick("ComboBox4", "E2")
         Type("PickUpStreetTextBox", "2 Low Road")
         Type("SetDownStreetTextBox", "3 Mill Lane")
-        Find("OrderDateDateTimePicker").Focus()
         CType(Find("OrderDateDateTimePicker"), DateTimePicker).Value = New Date(2026, 12, 3, 9, 30, 0)
         Type("ChargeTextBox", "20")
         Click("Button11")
