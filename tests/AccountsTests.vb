@@ -27,8 +27,7 @@ Public Class AccountsTests
     ''' <summary>Edit, then choose the record in the ID picker.</summary>
     Private Sub EditRecord(ByVal a As Account, ByVal id As String)
         Click(a.EditButton)
-        CType(Find(a.Picker), ComboBox).SelectedIndex = CType(Find(a.Picker), ComboBox).FindStringExact(id)
-        Application.DoEvents()
+        Pick(a.Picker, id)
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
@@ -64,7 +63,7 @@ Public Class AccountsTests
 
         Assert.Equal(a.HasJobs, Messages.Last())
         Assert.Equal(1L, Count(a))
-        Assert.Equal(CType(Find(a.Picker), ComboBox).Items.Count, 1)
+        Assert.Equal(1, CType(Find(a.Picker), ComboBox).Items.Count)
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>

@@ -58,6 +58,13 @@ Public MustInherit Class FormTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Chooses an item of a drop-down list by its text.</summary>
+    Protected Sub Pick(ByVal picker As String, ByVal text As String)
+        Dim box = CType(Find(picker), ComboBox)
+        box.SelectedIndex = box.FindStringExact(text)
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Clicks a button after moving the focus to it, answering each message box shown.</summary>
     Protected Sub Click(ByVal button As String)
         Dim timer As New Timer With {.Interval = 50}

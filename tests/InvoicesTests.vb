@@ -7,8 +7,7 @@ Public Class InvoicesTests
         Execute("INSERT INTO Customers (CustomerID) VALUES ('O''Brien')")
         Open("TabPage4")
 
-        Dim customer = CType(Find("ComboBox5"), ComboBox)
-        customer.SelectedIndex = customer.FindStringExact("O'Brien")
+        Pick("ComboBox5", "O'Brien")
         CType(Find("DateTimePicker1"), DateTimePicker).Value = New Date(2026, 12, 1)
         CType(Find("DateTimePicker2"), DateTimePicker).Value = New Date(2026, 12, 15)
         Click("Button13")

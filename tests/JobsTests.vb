@@ -11,12 +11,6 @@ Public Class JobsTests
         Open("TabPage3")
     End Sub
 
-    Private Sub Pick(ByVal picker As String, ByVal id As String)
-        Dim box = CType(Find(picker), ComboBox)
-        box.SelectedIndex = box.FindStringExact(id)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub NewBookingIsSavedWithTheNextOrderIdAndThePickedIds()
         Click("Button10")
