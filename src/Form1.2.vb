@@ -657,6 +657,7 @@ Partial Public Class Form1
     ''' Employees is reloaded each time this tab is entered, so it shows rows saved elsewhere.
     ''' </summary>
     Private Sub TabPage2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
+        ' See TabPage1_Enter.
         If TabPage2.ContainsFocus Then Exit Sub
         Me.EmployeesTableAdapter.Fill(Me.CabdataDataSet.Employees)
     End Sub
@@ -721,6 +722,7 @@ Partial Public Class Form1
     ''' shown are current.
     ''' </summary>
     Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
+        ' See TabPage1_Enter.
         If TabPage3.ContainsFocus Then Exit Sub
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
         Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
