@@ -245,6 +245,8 @@ Partial Public Class Form1
             BindingNavigator1.Enabled = True
         Catch exNoNull As NoNullAllowedException
             MsgBox("Customer ID Can't be Blank")
+            ' As after New, the reload drops the new row that has no ID.
+            Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
             CustomersBindingSource.MoveLast()
             BindingNavigator1.Enabled = True
             bFlag = 1
@@ -462,10 +464,10 @@ Partial Public Class Form1
         ' blank here.
         If CustomerIDTextBox1.Text = Nothing Or EmployeeIDTextBox1.Text = Nothing Then
             MsgBox("Customer ID and Employee's ID can't be blank")
-            ' Refilling the Job table from the database drops the unsaved row that was being
-            ' added.
-            Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
+            ' The unsaved row that was being added is removed, and the Job table is refilled from
+            ' the database.
             Me.JobBindingSource.RemoveCurrent()
+            Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
             Button11.Enabled = False
             Button9.Enabled = False
             ComboBox3.Visible = False
@@ -636,9 +638,11 @@ Partial Public Class Form1
     ''' Customers is reloaded each time this tab is entered, so it shows rows saved on other tabs.
     ''' </summary>
     Private Sub TabPage1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
-        ' Mono raises Enter again when the focus moves between two controls inside the tab. The
-        ' focus is then still inside, and a reload there would drop the record being edited.
-        If TabPage1.ContainsFocus Then Exit Sub
+        ' Mono raises Enter again when the focus moves between two controls inside the tab, and a
+        ' reload there would drop the record being edited. Only the first Enter after the tab was
+        ' left reloads.
+        If enteredTab Is TabPage1 Then Exit Sub
+        enteredTab = TabPage1
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
     End Sub
     Private Sub TabPage1_GiveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles TabPage1.GiveFeedback
@@ -649,8 +653,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TabPage1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave
+    ''' <summary>The tab that was reloaded when it was entered, until it is left.</summary>
+    Private enteredTab As TabPage
 
+    Private Sub TabPage1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave
+        enteredTab = Nothing
     End Sub
 
     ''' <summary>
@@ -658,12 +665,17 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TabPage2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
         ' See TabPage1_Enter.
-        If TabPage2.ContainsFocus Then Exit Sub
+        If enteredTab Is TabPage2 Then Exit Sub
+        enteredTab = TabPage2
         Me.EmployeesTableAdapter.Fill(Me.CabdataDataSet.Employees)
     End Sub
 
     Private Sub TabPage2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.GotFocus
 
+    End Sub
+
+    Private Sub TabPage2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Leave
+        enteredTab = Nothing
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -723,7 +735,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
         ' See TabPage1_Enter.
-        If TabPage3.ContainsFocus Then Exit Sub
+        If enteredTab Is TabPage3 Then Exit Sub
+        enteredTab = TabPage3
         Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
         Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
     End Sub
@@ -733,7 +746,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabPage3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Leave
-
+        enteredTab = Nothing
     End Sub
 
     Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click

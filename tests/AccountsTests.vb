@@ -54,16 +54,37 @@ Public Class AccountsTests
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
-    Public Sub DeleteOfARecordWithJobsIsRefusedAndTheRowStays(ByVal a As Account)
+    Public Sub SecondNewRecordIsStoredAsANewRow(ByVal a As Account)
         AddCustomerEmployeeAndJob()
+        Open(a.Tab)
+
+        Click(a.NewButton)
+        Type(a.IdBox, "X2")
+        Type(a.NameBox, "Beta")
+        Click(a.SaveButton)
+        Click(a.NewButton)
+        Type(a.NameBox, "Gamma")
+        Type(a.IdBox, "X3")
+        Click(a.SaveButton)
+
+        Assert.Equal(3L, Count(a))
+        Assert.Equal({"Beta", "Gamma"}, {StoredName(a, "X2"), StoredName(a, "X3")})
+    End Sub
+
+    <Theory, MemberData(NameOf(Tabs))>
+    Public Sub DeleteOfARecordWithJobsIsRefusedThenThePickedRecordIsDeleted(ByVal a As Account)
+        AddCustomerEmployeeAndJob()
+        Execute("INSERT INTO " & a.Table & " (" & a.IdColumn & ") VALUES ('X2')")
         Open(a.Tab)
 
         EditRecord(a, a.Existing)
         Click(a.DeleteButton)
-
         Assert.Equal(a.HasJobs, Messages.Last())
-        Assert.Equal(1L, Count(a))
-        Assert.Equal(1, CType(Find(a.Picker), ComboBox).Items.Count)
+        Assert.Equal(2, CType(Find(a.Picker), ComboBox).Items.Count)
+
+        EditRecord(a, "X2")
+        Click(a.DeleteButton)
+        Assert.Equal(a.Existing, Execute("SELECT group_concat(" & a.IdColumn & ") FROM " & a.Table))
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
@@ -87,12 +108,14 @@ Public Class AccountsTests
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
-    Public Sub EnteringTheTabShowsRowsStoredSinceTheLoad(ByVal a As Account)
-        Open("TabPage5")
+    Public Sub EnteringTheTabAgainShowsRowsStoredSinceTheLoad(ByVal a As Account)
+        Open(a.Tab)
         Execute("INSERT INTO " & a.Table & " (" & a.IdColumn & ") VALUES ('X9')")
 
-        CType(Find("TabControl1"), TabControl).SelectedTab = CType(Find(a.Tab), TabPage)
-        Application.DoEvents()
+        For Each page In {"TabPage5", a.Tab}
+            CType(Find("TabControl1"), TabControl).SelectedTab = CType(Find(page), TabPage)
+            Application.DoEvents()
+        Next
 
         Assert.NotEqual(-1, CType(Find(a.Picker), ComboBox).FindStringExact("X9"))
     End Sub

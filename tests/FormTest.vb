@@ -51,30 +51,42 @@ Public MustInherit Class FormTest
         Return Form.Controls.Find(name, True)(0)
     End Function
 
-    ''' <summary>Types into a box as a person does: the box has the focus while its text changes.</summary>
+    ''' <summary>Types into a box as a person does: a click puts the focus in it, then its text changes.</summary>
     Protected Sub Type(ByVal box As String, ByVal text As String)
-        Find(box).Focus()
+        MouseClick(Find(box))
         Find(box).Text = text
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Chooses an item of a drop-down list by its text.</summary>
+    ''' <summary>Clicks a drop-down list, then chooses an item of it by its text.</summary>
     Protected Sub Pick(ByVal picker As String, ByVal text As String)
         Dim box = CType(Find(picker), ComboBox)
+        MouseClick(box)
         box.SelectedIndex = box.FindStringExact(text)
+        box.DroppedDown = False
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Clicks a button after moving the focus to it, answering each message box shown.</summary>
+    ''' <summary>Clicks a button, answering each message box shown.</summary>
     Protected Sub Click(ByVal button As String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, AddressOf AnswerMessageBox
         timer.Start()
-        Find(button).Focus()
-        Application.DoEvents()
-        CType(Find(button), Button).PerformClick()
-        Application.DoEvents()
+        MouseClick(Find(button))
         timer.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The left mouse button goes down and up near the right edge of the control, through the
+    ''' control's own messages, as they come when a person clicks it.
+    ''' </summary>
+    Private Sub MouseClick(ByVal target As Control)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim point = New IntPtr((target.Height \ 2) << 16 Or (target.Width - 4))
+        For Each message In {&H201, &H202}
+            wndProc.Invoke(target, {Windows.Forms.Message.Create(target.Handle, message, New IntPtr(1), point)})
+            Application.DoEvents()
+        Next
     End Sub
 
     Private Sub AnswerMessageBox(ByVal sender As Object, ByVal e As EventArgs)

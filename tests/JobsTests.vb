@@ -12,7 +12,7 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub NewBookingIsSavedWithTheNextOrderIdAndThePickedIds()
+    Public Sub NewBookingsAreSavedWithTheNextOrderIdAndThePickedIds()
         Click("Button10")
         Assert.Equal("8", Find("OrderIdTextBox").Text)
         Pick("ComboBox3", "C2")
@@ -28,6 +28,11 @@ Public Class JobsTests
                      Execute("SELECT CustomerID || '|' || EmployeeID || '|' || PickUpStreet || '|' || SetDownStreet || '|' || Charge || '|' || strftime('%Y-%m-%d %H:%M', OrderDate) FROM Job WHERE OrderId = 8"))
         Click("Button10")
         Assert.Equal("9", Find("OrderIdTextBox").Text)
+        Pick("ComboBox3", "C1")
+        Pick("ComboBox4", "E1")
+        Type("PickUpStreetTextBox", "4 Bank Street")
+        Click("Button11")
+        Assert.Equal("7:1 High Street,8:2 Low Road,9:4 Bank Street", Execute("SELECT group_concat(OrderId || ':' || PickUpStreet, ',') FROM Job"))
     End Sub
 
     <Fact>
@@ -48,7 +53,7 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub BookingWithoutCustomerOrEmployeeIsRefused()
+    Public Sub BookingWithoutCustomerOrEmployeeIsRefusedAndNothingElseChanges()
         Click("Button10")
         Pick("ComboBox3", "C2")
         Type("PickUpStreetTextBox", "2 Low Road")
@@ -56,6 +61,12 @@ Public Class JobsTests
 
         Assert.Equal({"Customer ID and Employee's ID can't be blank"}, Messages)
         Assert.Equal(1L, Execute("SELECT COUNT(*) FROM Job"))
+
+        Click("Button10")
+        Pick("ComboBox3", "C1")
+        Pick("ComboBox4", "E2")
+        Click("Button11")
+        Assert.Equal("7,8", Execute("SELECT group_concat(OrderId) FROM Job"))
     End Sub
 
     <Fact>
