@@ -42,33 +42,23 @@ Public Class AccountsTests
         Assert.Equal("Beta", StoredName(a, "X2"))
         Assert.Equal({"Record Saved Successfully"}, Messages)
 
-        EditRecord(a, "X2")
-        Type(a.NameBox, "Gamma")
-        Click(a.SaveButton)
-        Assert.Equal("Gamma", StoredName(a, "X2"))
-
-        EditRecord(a, "X2")
-        Click(a.DeleteButton)
-        Assert.Equal(1L, Count(a))
-        Assert.Null(StoredName(a, "X2"))
-    End Sub
-
-    <Theory, MemberData(NameOf(Tabs))>
-    Public Sub SecondNewRecordIsStoredAsANewRow(ByVal a As Account)
-        AddCustomerEmployeeAndJob()
-        Open(a.Tab)
-
-        Click(a.NewButton)
-        Type(a.IdBox, "X2")
-        Type(a.NameBox, "Beta")
-        Click(a.SaveButton)
+        ' A second new record, with its name typed before its ID.
         Click(a.NewButton)
         Type(a.NameBox, "Gamma")
         Type(a.IdBox, "X3")
         Click(a.SaveButton)
-
         Assert.Equal(3L, Count(a))
-        Assert.Equal({"Beta", "Gamma"}, {StoredName(a, "X2"), StoredName(a, "X3")})
+        Assert.Equal("Gamma", StoredName(a, "X3"))
+
+        EditRecord(a, "X2")
+        Type(a.NameBox, "Delta")
+        Click(a.SaveButton)
+        Assert.Equal("Delta", StoredName(a, "X2"))
+
+        EditRecord(a, "X2")
+        Click(a.DeleteButton)
+        Assert.Equal(2L, Count(a))
+        Assert.Null(StoredName(a, "X2"))
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
