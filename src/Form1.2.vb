@@ -13,7 +13,7 @@ Partial Public Class Form1
             If _arg.Split(CChar("="))(0).ToLower = "/u" Then
                 Dim msiPath = _arg.Split(CChar("="))(1)
                 Dim sysDir = Environment.GetFolderPath(Environment.SpecialFolder.System)
-                Dim unInstaller As New ProcessStartInfo(sysDir & "\msiexec.exe", "/i " & msiPath)
+                Dim unInstaller As New ProcessStartInfo(sysDir & "\msiexec.exe", "/x " & msiPath)
                 Process.Start(unInstaller)
                 Me.Close()
                 Application.Exit()
@@ -147,9 +147,13 @@ Partial Public Class Form1
             EmployeesBindingSource.MoveLast()
             EmployeesBindingNavigator.Enabled = True
             bFlag = 1
+        Catch ex As System.Exception
+            MsgBox(ex.Message)
+            EmployeesBindingSource.MoveLast()
+            EmployeesBindingNavigator.Enabled = True
+            bFlag = 1
         Finally
-            ' bFlag becomes 1 only in the constraint catches above. At 0, the save is reported as
-            ' a success.
+            ' bFlag becomes 1 in each catch above. At 0, the save is reported as a success.
             If bFlag = 0 Then
                 MsgBox("Record Saved Successfully")
                 EmployeesBindingNavigator.Enabled = True
@@ -229,7 +233,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' bFlag becomes 1 only when a constraint error is caught. The success message below
+        ' bFlag becomes 1 when the save fails and an error is caught. The success message below
         ' depends on it.
         Dim bFlag As Integer
         Try
@@ -252,6 +256,13 @@ Partial Public Class Form1
             bFlag = 1
         Catch exNoDup As ConstraintException
             MsgBox("Customer ID already exists")
+            CustomersBindingSource.MoveLast()
+            BindingNavigator1.Enabled = True
+            bFlag = 1
+        Catch ex As System.Exception
+            MsgBox(ex.Message)
+            ' Save is disabled below, so the reload drops the row that was not stored.
+            Me.CustomersTableAdapter.Fill(Me.CabdataDataSet.Customers)
             CustomersBindingSource.MoveLast()
             BindingNavigator1.Enabled = True
             bFlag = 1
@@ -585,7 +596,9 @@ Partial Public Class Form1
             Catch exNotExist As ArgumentException
 
             Catch exRef As Common.DbException
-
+                MsgBox(exRef.Message)
+                ' The reload brings back the job that RemoveCurrent marked deleted.
+                Me.JobTableAdapter.Fill(Me.CabdataDataSet.Job)
             Catch exPos As InvalidOperationException
 
             End Try

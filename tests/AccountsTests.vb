@@ -98,6 +98,21 @@ Public Class AccountsTests
     End Sub
 
     <Theory, MemberData(NameOf(Tabs))>
+    Public Sub SaveThatTheDatabaseRefusesIsNotReportedAsSaved(ByVal a As Account)
+        Open(a.Tab)
+        Click(a.NewButton)
+        Type(a.IdBox, "X5")
+        Type(a.NameBox, "Mine")
+        ' Meanwhile another copy of the program stores the same ID.
+        Execute("INSERT INTO " & a.Table & " (" & a.IdColumn & ", " & a.NameColumn & ") VALUES ('X5', 'Theirs')")
+        Click(a.SaveButton)
+
+        Assert.DoesNotContain("Record Saved Successfully", Messages)
+        Assert.Single(Messages)
+        Assert.Equal("Theirs", StoredName(a, "X5"))
+    End Sub
+
+    <Theory, MemberData(NameOf(Tabs))>
     Public Sub EnteringTheTabAgainShowsRowsStoredSinceTheLoad(ByVal a As Account)
         Open(a.Tab)
         Execute("INSERT INTO " & a.Table & " (" & a.IdColumn & ") VALUES ('X9')")

@@ -72,8 +72,11 @@ Public MustInherit Class FormTest
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, AddressOf AnswerMessageBox
         timer.Start()
-        MouseClick(Find(button))
-        timer.Dispose()
+        Try
+            MouseClick(Find(button))
+        Finally
+            timer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
