@@ -669,7 +669,7 @@ Partial Public Class Form1
     ''' <summary>The tab that was reloaded when it was entered, until it is left.</summary>
     Private enteredTab As TabPage
 
-    Private Sub TabPage1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave
+    Private Sub TabPage_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Leave, TabPage2.Leave, TabPage3.Leave
         enteredTab = Nothing
     End Sub
 
@@ -685,10 +685,6 @@ Partial Public Class Form1
 
     Private Sub TabPage2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.GotFocus
 
-    End Sub
-
-    Private Sub TabPage2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Leave
-        enteredTab = Nothing
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -756,10 +752,6 @@ Partial Public Class Form1
 
     Private Sub TabPage3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.GotFocus
 
-    End Sub
-
-    Private Sub TabPage3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Leave
-        enteredTab = Nothing
     End Sub
 
     Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click
