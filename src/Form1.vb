@@ -1,17 +1,15 @@
-Imports System.Drawing.Printing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CustomersTableAdapter.Fill(CabdataDataSet.Customers)
         Dim startupArgs() As String = Environment.GetCommandLineArgs
-        Dim startupPath = Application.StartupPath
-        For Each _arg As String In startupArgs
+        For Each arg As String In startupArgs
             ' Arguments take the form /u=path, and the part before "=" is matched without regard
             ' to case. The path after "=" goes to msiexec. End then stops the process before the
             ' other tables below are loaded.
-            If _arg.Split(CChar("="))(0).ToLower = "/u" Then
-                Dim msiPath = _arg.Split(CChar("="))(1)
+            If arg.Split("="c)(0).ToLower = "/u" Then
+                Dim msiPath = arg.Split("="c)(1)
                 Dim sysDir = Environment.GetFolderPath(Environment.SpecialFolder.System)
                 Dim unInstaller As New ProcessStartInfo(sysDir & "\msiexec.exe", "/x " & msiPath)
                 Process.Start(unInstaller)
