@@ -612,19 +612,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        Dim orderPath = Application.StartupPath
-        Dim orderDate As Date
-        Dim connString As String
-        Dim Optr As String
+        Dim startupPath = Application.StartupPath
+        Dim endDate As Date
+        Dim selectionFormula As String
+        Dim customerId As String
         Dim DateTimePickerValue1 As Date
         Dim DateTimePickerValue0 As Date
         Dim DateTimePickerValue3 As String
 
-        Optr = ComboBox5.Text
+        customerId = ComboBox5.Text
 
         DateTimePickerValue1 = CDate(DateTimePicker1.Text)
 
-        orderDate = CDate(DateTimePicker2.Text)
+        endDate = CDate(DateTimePicker2.Text)
 
         DateTimePickerValue0 = CDate(Format(DateTimePicker1.Value, "dd/MM/yyyy"))
 
@@ -633,14 +633,14 @@ Partial Public Class Form1
         ' The customer ID sits inside a quoted Crystal string, so each ' in it is doubled. The two
         ' dates are passed as the pickers' display text to CDateTime, so they are read in the
         ' format the pickers show.
-        connString = "{Job.CustomerID} = '" & Optr.Replace("'", "''") & "' AND {Job.OrderDate} in  CDateTime('" & DateTimePicker1.Text & "') to CDateTime('" & DateTimePicker2.Text & "')"
+        selectionFormula = "{Job.CustomerID} = '" & customerId.Replace("'", "''") & "' AND {Job.OrderDate} in  CDateTime('" & DateTimePicker1.Text & "') to CDateTime('" & DateTimePicker2.Text & "')"
 
         ' The selection formula is set before the report source, so the report is filtered by this
         ' customer and date range when it loads.
-        CrystalReportViewer1.SelectionFormula = (connString)
+        CrystalReportViewer1.SelectionFormula = selectionFormula
 
         ' The report file is looked for in the folder the program runs from.
-        CrystalReportViewer1.ReportSource = orderPath & "\CrystalReport4.rpt"
+        CrystalReportViewer1.ReportSource = startupPath & "\CrystalReport4.rpt"
 
 
     End Sub
